@@ -37,4 +37,9 @@ Public Class VentanasTests
         Assert.Contains(GetType(ventana_principal).Assembly.GetName().Version.ToString(), Programa.Forms.ventana_version.texto_version.Text)
     End Sub
 
+    <Fact>
+    Public Sub AcercaDeManualAbreLaCarpetaDeAyuda()
+        Assert.Null(Record.Exception(Sub() Programa.Forms.ventana_paso_3.VerInstruccionesDeUsoToolStripMenuItem.PerformClick()))
+    End Sub
+
 End Class
