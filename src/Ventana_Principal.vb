@@ -9,7 +9,7 @@ Public Class ventana_principal
     Private Sub paso_2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles paso_2.Click
 
         'Run the solver .exe maximized and wait for it
-        Shell("Brinerel_Solver_2x2x2_LBL.exe", AppWinStyle.MaximizedFocus, True, 500)
+        Shell("Brinerel_Solver_2x2x2_LBL.exe", AppWinStyle.MaximizedFocus, True)
 
         ' Relative paths resolve against the current working directory, and ReadAllText throws if
         ' the file is missing.

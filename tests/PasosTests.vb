@@ -22,6 +22,25 @@ Public Class PasosTests
     End Sub
 
     <Fact>
+    Public Sub Paso2EsperaAlSolverAunqueTardeMasDeMedioSegundo()
+        Programa.Forms.ventana_errores.Hide()
+        File.WriteAllText("program_files/errors.txt", "An error of an earlier run")
+        File.Move("Brinerel_Solver_2x2x2_LBL.exe", "solver_lento.exe")
+        Try
+            File.WriteAllText("Brinerel_Solver_2x2x2_LBL.exe", "#!/bin/sh" & vbLf & "sleep 1" & vbLf & "exec mono solver_lento.exe" & vbLf)
+            Process.Start("chmod", "+x Brinerel_Solver_2x2x2_LBL.exe").WaitForExit()
+            Pintar("white white white white", "green green green green", "red red red red",
+                   "blue blue blue blue", "orange orange orange orange", "yellow yellow yellow yellow")
+            Programa.Forms.ventana_paso_1.aceptar.PerformClick()
+            principal.paso_2.PerformClick()
+            Assert.False(Programa.Forms.ventana_errores.Visible)
+        Finally
+            File.Delete("Brinerel_Solver_2x2x2_LBL.exe")
+            File.Move("solver_lento.exe", "Brinerel_Solver_2x2x2_LBL.exe")
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub Paso2MuestraLosErroresDeUnCuboMalPintado()
         Pintar("green white white white", "green green green green", "red red red red",
                "blue blue blue blue", "orange orange orange orange", "yellow yellow yellow yellow")
