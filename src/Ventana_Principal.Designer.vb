@@ -28,7 +28,7 @@ Partial Class ventana_principal
         Me.paso_3 = New System.Windows.Forms.Button
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip
         Me.MenúToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.ToolStripTextBox1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.SalirToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.OpcionesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.PáginaWebDeBrinerelRubikToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.VerInstruccionesDeUsoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -75,16 +75,16 @@ Partial Class ventana_principal
         '
         'MenúToolStripMenuItem
         '
-        Me.MenúToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripTextBox1})
+        Me.MenúToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SalirToolStripMenuItem})
         Me.MenúToolStripMenuItem.Name = "MenúToolStripMenuItem"
         Me.MenúToolStripMenuItem.Size = New System.Drawing.Size(37, 20)
         Me.MenúToolStripMenuItem.Text = "File"
         '
-        'ToolStripTextBox1
+        'SalirToolStripMenuItem
         '
-        Me.ToolStripTextBox1.Name = "ToolStripTextBox1"
-        Me.ToolStripTextBox1.Size = New System.Drawing.Size(92, 22)
-        Me.ToolStripTextBox1.Text = "Exit"
+        Me.SalirToolStripMenuItem.Name = "SalirToolStripMenuItem"
+        Me.SalirToolStripMenuItem.Size = New System.Drawing.Size(92, 22)
+        Me.SalirToolStripMenuItem.Text = "Exit"
         '
         'OpcionesToolStripMenuItem
         '
@@ -141,7 +141,7 @@ Partial Class ventana_principal
     Friend WithEvents paso_3 As System.Windows.Forms.Button
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents MenúToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripTextBox1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SalirToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents OpcionesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PáginaWebDeBrinerelRubikToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents VerInstruccionesDeUsoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -56,7 +56,7 @@ Public Class ventana_principal
     ''' <summary>
     ''' End stops the process at once, without raising the forms' closing events.
     ''' </summary>
-    Private Sub ToolStripTextBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripTextBox1.Click
+    Private Sub SalirToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SalirToolStripMenuItem.Click
 
         End
 

@@ -13,7 +13,7 @@ Public Class ventana_paso_3
         Me.Hide()
     End Sub
 
-    Private Sub ToolStripTextBox2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripTextBox2.Click
+    Private Sub VolverAlMenúPrincipalToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VolverAlMenúPrincipalToolStripMenuItem.Click
         ventana_principal.Show()
         Me.Hide()
     End Sub
@@ -37,7 +37,7 @@ Public Class ventana_paso_3
     ''' <summary>
     ''' End stops the whole process at once, and other open forms get no FormClosing event.
     ''' </summary>
-    Private Sub ToolStripTextBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripTextBox1.Click
+    Private Sub SalirToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SalirToolStripMenuItem.Click
         End
     End Sub
 

@@ -52,9 +52,9 @@ Partial Class ventana_configuracion_colores
         Me.borrar = New System.Windows.Forms.Button()
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
         Me.MenúToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripTextBox2 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.VolverAlMenúPrincipalToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.VolverAIntroducciónDeColoresToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripTextBox1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SalirToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.OpcionesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PáginaWebDeBrinerelRubikToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.VerInstruccionesDeUsoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -320,16 +320,16 @@ Partial Class ventana_configuracion_colores
         '
         'MenúToolStripMenuItem
         '
-        Me.MenúToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripTextBox2, Me.VolverAIntroducciónDeColoresToolStripMenuItem, Me.ToolStripTextBox1})
+        Me.MenúToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.VolverAlMenúPrincipalToolStripMenuItem, Me.VolverAIntroducciónDeColoresToolStripMenuItem, Me.SalirToolStripMenuItem})
         Me.MenúToolStripMenuItem.Name = "MenúToolStripMenuItem"
         Me.MenúToolStripMenuItem.Size = New System.Drawing.Size(37, 20)
         Me.MenúToolStripMenuItem.Text = "File"
         '
-        'ToolStripTextBox2
+        'VolverAlMenúPrincipalToolStripMenuItem
         '
-        Me.ToolStripTextBox2.Name = "ToolStripTextBox2"
-        Me.ToolStripTextBox2.Size = New System.Drawing.Size(185, 22)
-        Me.ToolStripTextBox2.Text = "Back to Main Menu"
+        Me.VolverAlMenúPrincipalToolStripMenuItem.Name = "VolverAlMenúPrincipalToolStripMenuItem"
+        Me.VolverAlMenúPrincipalToolStripMenuItem.Size = New System.Drawing.Size(185, 22)
+        Me.VolverAlMenúPrincipalToolStripMenuItem.Text = "Back to Main Menu"
         '
         'VolverAIntroducciónDeColoresToolStripMenuItem
         '
@@ -337,11 +337,11 @@ Partial Class ventana_configuracion_colores
         Me.VolverAIntroducciónDeColoresToolStripMenuItem.Size = New System.Drawing.Size(185, 22)
         Me.VolverAIntroducciónDeColoresToolStripMenuItem.Text = "Back to Enter colours"
         '
-        'ToolStripTextBox1
+        'SalirToolStripMenuItem
         '
-        Me.ToolStripTextBox1.Name = "ToolStripTextBox1"
-        Me.ToolStripTextBox1.Size = New System.Drawing.Size(185, 22)
-        Me.ToolStripTextBox1.Text = "Exit"
+        Me.SalirToolStripMenuItem.Name = "SalirToolStripMenuItem"
+        Me.SalirToolStripMenuItem.Size = New System.Drawing.Size(185, 22)
+        Me.SalirToolStripMenuItem.Text = "Exit"
         '
         'OpcionesToolStripMenuItem
         '
@@ -444,8 +444,8 @@ Partial Class ventana_configuracion_colores
     Friend WithEvents borrar As System.Windows.Forms.Button
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents MenúToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripTextBox2 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripTextBox1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VolverAlMenúPrincipalToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SalirToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents OpcionesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PáginaWebDeBrinerelRubikToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents VerInstruccionesDeUsoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -304,7 +304,7 @@ Public Class ventana_configuracion_colores
     ''' <summary>
     ''' Both this form and ventana_paso_1 are hidden so only the main window remains visible.
     ''' </summary>
-    Private Sub ToolStripTextBox2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripTextBox2.Click
+    Private Sub VolverAlMenúPrincipalToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VolverAlMenúPrincipalToolStripMenuItem.Click
         ventana_principal.Show()
         ventana_paso_1.Hide()
         Me.Hide()
@@ -313,7 +313,7 @@ Public Class ventana_configuracion_colores
     ''' <summary>
     ''' End stops the process at once, and form closing events do not run.
     ''' </summary>
-    Private Sub ToolStripTextBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripTextBox1.Click
+    Private Sub SalirToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SalirToolStripMenuItem.Click
         End
     End Sub
 

@@ -71,8 +71,8 @@ Partial Class ventana_paso_1
         Me.GuardarConfiguraciónDeColoresToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.CargarConfiguraciónDeColoresToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator()
-        Me.ToolStripTextBox2 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripTextBox1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.VolverAlMenúPrincipalToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SalirToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.OpcionesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PáginaWebDeBrinerelRubikToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.VerInstruccionesDeUsoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -519,7 +519,7 @@ Partial Class ventana_paso_1
         '
         'MenúToolStripMenuItem
         '
-        Me.MenúToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.GuardarConfiguraciónDeColoresToolStripMenuItem, Me.CargarConfiguraciónDeColoresToolStripMenuItem, Me.ToolStripSeparator1, Me.ToolStripTextBox2, Me.ToolStripTextBox1})
+        Me.MenúToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.GuardarConfiguraciónDeColoresToolStripMenuItem, Me.CargarConfiguraciónDeColoresToolStripMenuItem, Me.ToolStripSeparator1, Me.VolverAlMenúPrincipalToolStripMenuItem, Me.SalirToolStripMenuItem})
         Me.MenúToolStripMenuItem.Name = "MenúToolStripMenuItem"
         Me.MenúToolStripMenuItem.Size = New System.Drawing.Size(37, 20)
         Me.MenúToolStripMenuItem.Text = "File"
@@ -541,17 +541,17 @@ Partial Class ventana_paso_1
         Me.ToolStripSeparator1.Name = "ToolStripSeparator1"
         Me.ToolStripSeparator1.Size = New System.Drawing.Size(218, 6)
         '
-        'ToolStripTextBox2
+        'VolverAlMenúPrincipalToolStripMenuItem
         '
-        Me.ToolStripTextBox2.Name = "ToolStripTextBox2"
-        Me.ToolStripTextBox2.Size = New System.Drawing.Size(221, 22)
-        Me.ToolStripTextBox2.Text = "Back to Main Menu"
+        Me.VolverAlMenúPrincipalToolStripMenuItem.Name = "VolverAlMenúPrincipalToolStripMenuItem"
+        Me.VolverAlMenúPrincipalToolStripMenuItem.Size = New System.Drawing.Size(221, 22)
+        Me.VolverAlMenúPrincipalToolStripMenuItem.Text = "Back to Main Menu"
         '
-        'ToolStripTextBox1
+        'SalirToolStripMenuItem
         '
-        Me.ToolStripTextBox1.Name = "ToolStripTextBox1"
-        Me.ToolStripTextBox1.Size = New System.Drawing.Size(221, 22)
-        Me.ToolStripTextBox1.Text = "Exit"
+        Me.SalirToolStripMenuItem.Name = "SalirToolStripMenuItem"
+        Me.SalirToolStripMenuItem.Size = New System.Drawing.Size(221, 22)
+        Me.SalirToolStripMenuItem.Text = "Exit"
         '
         'OpcionesToolStripMenuItem
         '
@@ -684,8 +684,8 @@ Partial Class ventana_paso_1
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents OpcionesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MenúToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripTextBox1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripTextBox2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SalirToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VolverAlMenúPrincipalToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents guardar_colores As System.Windows.Forms.Button
     Friend WithEvents cargar_colores As System.Windows.Forms.Button
     Friend WithEvents GuardarConfiguraciónDeColoresToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

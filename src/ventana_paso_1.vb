@@ -378,14 +378,14 @@ Friend Class ventana_paso_1
     ''' <summary>
     ''' End stops the process at once, and the closing events of open windows do not run.
     ''' </summary>
-    Private Sub ToolStripTextBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripTextBox1.Click
+    Private Sub SalirToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SalirToolStripMenuItem.Click
         End
     End Sub
 
     ''' <summary>
     ''' Hide keeps the entered colours for the next time this screen is shown.
     ''' </summary>
-    Private Sub ToolStripTextBox2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripTextBox2.Click
+    Private Sub VolverAlMenúPrincipalToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VolverAlMenúPrincipalToolStripMenuItem.Click
         ventana_principal.Show()
         Me.Hide()
     End Sub
