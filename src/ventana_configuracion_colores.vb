@@ -265,7 +265,7 @@ Public Class ventana_configuracion_colores
         Me.Hide()
     End Sub
 
-    Private Sub Label2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles texto_1.Click, texto_2.Click, texto_3.Click, texto_4.Click, texto_5.Click, texto_6.Click, texto_7.Click, texto_8.Click, texto_9.Click, texto_10.Click
+    Private Sub texto_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles texto_1.Click, texto_2.Click, texto_3.Click, texto_4.Click, texto_5.Click, texto_6.Click, texto_7.Click, texto_8.Click, texto_9.Click, texto_10.Click
 
     End Sub
 

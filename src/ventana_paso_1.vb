@@ -44,7 +44,7 @@ Friend Class ventana_paso_1
 
     End Sub
 
-    Private Sub Panel1_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles colores.Paint
+    Private Sub colores_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles colores.Paint
 
 
     End Sub
