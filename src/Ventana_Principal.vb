@@ -19,7 +19,7 @@ Public Class ventana_principal
         ' errors file shows nothing.
         If errors.Length() > 6 Then
 
-            ventana_errores.texto_errores.Text = My.Computer.FileSystem.ReadAllText("program_files/errors.txt")
+            ventana_errores.texto_errores.Text = errors
             ventana_errores.Show()
 
         End If
